@@ -6,8 +6,8 @@ Imports MELRADEXStdBaseWLib
 Imports System.Runtime.Serialization
 Imports System.ServiceModel
 Imports System.Text
-Imports SPIDBLib
-Imports SPIDBLib.MELRADEXAdoNet
+Imports NorriVik
+Imports NorriVik.DataHelper
 
 Namespace NorriVik
 Public Class MELRADEXLicense

@@ -2,8 +2,6 @@ Imports System.ServiceModel
 
 Public Class LicExceptionDataTests
 
-    Private Shared ReadOnly Base As New MELRADEXBase("NorriVik4Tests", ProductIds.SPSQL, "4.0.0", "4.0.0.0", False)
-
     <Fact>
     Public Sub CarriesAMELRADEXExceptionAndFlattensItsInnerException()
         Dim Inner As New InvalidOperationException("disk full")

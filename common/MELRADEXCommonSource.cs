@@ -7,7 +7,7 @@ using System.Diagnostics;
 using System.Globalization;
 using System.Data.SqlTypes;
 
-using SPIStdBaseLib;
+using MELRADEXStdBaseLib;
 
 /////////////////////////////////////////////////////////////////////////
 // Module:          NorriVik4
@@ -15,14 +15,14 @@ using SPIStdBaseLib;
 /////////////////////////////////////////////////////////////////////////
 
 
-static class SPIBaseSource {
+static class MELRADEXCommonSource {
 
     private static readonly object m_LockTextResourceMgr = new object();
     private static ResourceManager m_TextResourceMgr;
-    private static bool m_SPI_MsgEnabled = true;
+    private static bool m_MELRADEX_MsgEnabled = true;
     private static bool m_MsgInit;
     private static readonly CultureInfo m_EnglishCultureInfo = new CultureInfo("en-US");
-    private static SPIBase _cSPI = null;
+    private static MELRADEXBase _cMELRADEX = null;
 
 
 
@@ -32,24 +32,24 @@ static class SPIBaseSource {
     /// null or a first instance. Replacing an existing instance with a different one is refused and
     /// logged with the caller's stack trace.
     /// </summary>
-    internal static SPIBase cSPI {
+    internal static MELRADEXBase cMELRADEX {
         get {
-            if (_cSPI == null) {
-                _cSPI = new SPIBase("SPI", SPIBase.ProductIds.None, SPI_ProductVersion(), SPI_AssemblyFileVersion(), false);
+            if (_cMELRADEX == null) {
+                _cMELRADEX = new MELRADEXBase("SPI", MELRADEXBase.ProductIds.None, MELRADEX_ProductVersion(), MELRADEX_AssemblyFileVersion(), false);
             }
-            return _cSPI;
+            return _cMELRADEX;
         }
         set {
             // Assigning null clears the instance, so the next read builds a new default one.
-            if (value == null || _cSPI == null) {
-                _cSPI = value;
-            } else if (value != _cSPI) {
-                _cSPI.cSPILog.InsertMsg(string.Format(
-                    "Attempt to change instance of SPIBase from Instance={0} to {1} ignored. ",
-                    _cSPI.InstanceId.ToString(),
+            if (value == null || _cMELRADEX == null) {
+                _cMELRADEX = value;
+            } else if (value != _cMELRADEX) {
+                _cMELRADEX.cMELRADEXLog.InsertMsg(string.Format(
+                    "Attempt to change instance of MELRADEXBase from Instance={0} to {1} ignored. ",
+                    _cMELRADEX.InstanceId.ToString(),
                     value.InstanceId.ToString()) +
                     Environment.NewLine +
-                    SPIBase.StackTrace(), true, true);
+                    MELRADEXBase.StackTrace(), true, true);
             }
         }
     }
@@ -57,9 +57,9 @@ static class SPIBaseSource {
     /// <summary>
     /// Reads the field rather than the property, so checking never creates the default instance.
     /// </summary>
-    internal static bool IsSPICommonInitialized {
+    internal static bool IsMELRADEXCommonInitialized {
         get {
-            return _cSPI != null;
+            return _cMELRADEX != null;
         }
     }
 
@@ -89,12 +89,12 @@ static class SPIBaseSource {
                 }
             }
         }
-        // Runs after the lock is released. The SPI_Msg call reenters this method but returns at
+        // Runs after the lock is released. The MELRADEX_Msg call reenters this method but returns at
         // the m_MsgInit check, so it cannot loop.
         if (m_TextResourceMgr == null) {
-            SPI_MsgEnabled = false;
+            MELRADEX_MsgEnabled = false;
         } else {
-            SPI_Msg("xlxll");
+            MELRADEX_Msg("xlxll");
         }
         return m_TextResourceMgr;
     }
@@ -103,14 +103,14 @@ static class SPIBaseSource {
     /// Reading this forces resource loading. While no resource manager exists, the getter returns
     /// false whatever was set.
     /// </summary>
-    internal static bool SPI_MsgEnabled {
+    internal static bool MELRADEX_MsgEnabled {
         get {
             if (TextResourceMgr() == null) {
-                m_SPI_MsgEnabled = false;
+                m_MELRADEX_MsgEnabled = false;
             }
-            return m_SPI_MsgEnabled;
+            return m_MELRADEX_MsgEnabled;
         }
-        set { m_SPI_MsgEnabled = value; }
+        set { m_MELRADEX_MsgEnabled = value; }
     }
 
     /// <summary>
@@ -118,7 +118,7 @@ static class SPIBaseSource {
     /// a non-English UI culture with an active log, the English text is also logged when it
     /// differs. Only culture names starting with "en-" count as English.
     /// </summary>
-    internal static string SPI_Msg(string Key) {
+    internal static string MELRADEX_Msg(string Key) {
         string rVal = null;
 
         try {
@@ -129,21 +129,21 @@ static class SPIBaseSource {
             if (rVal == null) {
                 rVal = "Undefined Msg: " + Key;
             } else if (!CultureInfo.CurrentUICulture.Name.StartsWith("en-") &&
-                        _cSPI != null && cSPI.cSPILog.LogIsActive) {
+                        _cMELRADEX != null && cMELRADEX.cMELRADEXLog.LogIsActive) {
                 string rEnglish = MgrTemp.GetString(Key, m_EnglishCultureInfo);
                 if (rEnglish != rVal) {
-                    _cSPI.cSPILog.InsertMsg("SPI_Msg " + Key + "=" + rEnglish.ToString(), true, true);
+                    _cMELRADEX.cMELRADEXLog.InsertMsg("MELRADEX_Msg " + Key + "=" + rEnglish.ToString(), true, true);
                 }
             }
         } catch (MissingManifestResourceException Exception) {
-            if (IsSPICommonInitialized) {
-                SPI_AssertErrAttach(Exception);
+            if (IsMELRADEXCommonInitialized) {
+                MELRADEX_AssertErrAttach(Exception);
             }
-            SPI_MsgEnabled = false;
+            MELRADEX_MsgEnabled = false;
             rVal = "Undefined Msg: " + Key;
         } catch (Exception exception) {
-            if (IsSPICommonInitialized) {
-                SPI_AssertErrAttach(exception);
+            if (IsMELRADEXCommonInitialized) {
+                MELRADEX_AssertErrAttach(exception);
             }
             rVal = "Undefined Msg: " + Key;
         }
@@ -153,7 +153,7 @@ static class SPIBaseSource {
     /// <summary>
     /// The English-logging check still tests the thread's UI culture, not the culture passed in.
     /// </summary>
-    internal static string SPI_Msg(string Key, CultureInfo CultureInfo) {
+    internal static string MELRADEX_Msg(string Key, CultureInfo CultureInfo) {
         string rVal = null;
         try {
             ResourceManager MgrTemp = TextResourceMgr();
@@ -163,21 +163,21 @@ static class SPIBaseSource {
             if (rVal == null) {
                 rVal = "Undefined Msg: " + Key;
             } else if (!CultureInfo.CurrentUICulture.Name.StartsWith("en-") &&
-                        _cSPI != null && _cSPI.cSPILog.LogIsActive) {
+                        _cMELRADEX != null && _cMELRADEX.cMELRADEXLog.LogIsActive) {
                 string rEnglish = MgrTemp.GetString(Key, m_EnglishCultureInfo);
                 if (rEnglish != rVal) {
-                    _cSPI.cSPILog.InsertMsg("SPI_Msg " + Key + "=" + rEnglish.ToString(), true, true);
+                    _cMELRADEX.cMELRADEXLog.InsertMsg("MELRADEX_Msg " + Key + "=" + rEnglish.ToString(), true, true);
                 }
             }
         } catch (MissingManifestResourceException Exception) {
-            if (IsSPICommonInitialized) {
-                SPI_AssertErrAttach(Exception);
+            if (IsMELRADEXCommonInitialized) {
+                MELRADEX_AssertErrAttach(Exception);
             }
-            SPI_MsgEnabled = false;
+            MELRADEX_MsgEnabled = false;
             rVal = "Undefined Msg: " + Key;
         } catch (Exception exception) {
-            if (IsSPICommonInitialized) {
-                SPI_AssertErrAttach(exception);
+            if (IsMELRADEXCommonInitialized) {
+                MELRADEX_AssertErrAttach(exception);
             }
             rVal = "Undefined Msg: " + Key;
         }
@@ -189,7 +189,7 @@ static class SPIBaseSource {
     /// holds a '{'. Otherwise they are appended space-separated, so "Copied" with "3" and "files"
     /// gives "Copied 3 files".
     /// </summary>
-    internal static string SPI_Msg(int MsgNumber, params string[] Inserts) {
+    internal static string MELRADEX_Msg(int MsgNumber, params string[] Inserts) {
         string rLogMsg = "";
         string rVal = "";
         try {
@@ -200,7 +200,7 @@ static class SPIBaseSource {
             if (rVal == null) {
                 rVal = "Undefined Msg: " + MsgNumber.ToString();
             } else if (!CultureInfo.CurrentUICulture.Name.StartsWith("en-") &&
-                        _cSPI != null && _cSPI.cSPILog.LogIsActive) {
+                        _cMELRADEX != null && _cMELRADEX.cMELRADEXLog.LogIsActive) {
                 rLogMsg = MgrTemp.GetString(MsgNumber.ToString(), m_EnglishCultureInfo);
             }
             if (Inserts.Length > 0) {
@@ -218,24 +218,20 @@ static class SPIBaseSource {
             }
         } catch (FormatException) {
             // Reached when the inserts cannot satisfy the placeholders. Each "{n}" is then
-            // replaced literally in order, so the placeholders that do match are still filled.
+            // replaced literally in order, so the placeholders that do match are still filled. An
+            // insert without its "{n}" is appended to both texts.
             int rInsertNo = 0;
             string rRemainder = "";
             string rTemp = null;
             foreach (string rInsert in Inserts) {
                 rTemp = rVal.Replace("{" + rInsertNo.ToString() + "}", rInsert);
                 if (rTemp == rVal) {
-                    rRemainder += " " + rTemp;
+                    rRemainder += " " + rInsert;
                 } else {
                     rVal = rTemp;
                 }
                 if (!string.IsNullOrWhiteSpace(rLogMsg)) {
-                    rTemp = rLogMsg.Replace("{" + rInsertNo.ToString() + "}", rInsert);
-                    if (rTemp == rLogMsg) {
-                        rRemainder += " " + rTemp;
-                    } else {
-                        rLogMsg = rTemp;
-                    }
+                    rLogMsg = rLogMsg.Replace("{" + rInsertNo.ToString() + "}", rInsert);
                 }
                 ++rInsertNo;
             }
@@ -244,20 +240,20 @@ static class SPIBaseSource {
                 rLogMsg += rRemainder;
             }
         } catch (MissingManifestResourceException Exception) {
-            if (IsSPICommonInitialized) {
-                SPI_AssertErrAttach(Exception);
+            if (IsMELRADEXCommonInitialized) {
+                MELRADEX_AssertErrAttach(Exception);
             }
-            SPI_MsgEnabled = false;
+            MELRADEX_MsgEnabled = false;
             rVal = "Undefined Msg: " + MsgNumber.ToString();
         } catch (Exception exception) {
-            if (IsSPICommonInitialized) {
-                SPI_AssertErrAttach(exception);
+            if (IsMELRADEXCommonInitialized) {
+                MELRADEX_AssertErrAttach(exception);
             }
             rVal = "Undefined Msg: " + MsgNumber.ToString();
         } finally {
             // Logs the English text even when lookup or formatting failed.
-            if (!string.IsNullOrWhiteSpace(rLogMsg) && _cSPI != null && _cSPI.cSPILog.LogIsActive) {
-                _cSPI.cSPILog.InsertMsg(rLogMsg, true, true);
+            if (!string.IsNullOrWhiteSpace(rLogMsg) && _cMELRADEX != null && _cMELRADEX.cMELRADEXLog.LogIsActive) {
+                _cMELRADEX.cMELRADEXLog.InsertMsg(rLogMsg, true, true);
             }
         }
         return rVal;
@@ -267,7 +263,7 @@ static class SPIBaseSource {
     /// Packs the 8-byte public key token with the first byte highest: bytes 01 02 03 04 05 06 07 08
     /// give 0x0102030405060708. Exactly eight bytes are read, so the assembly must be strong-named.
     /// </summary>
-    internal static bool SPI_MsgToken(ulong Token, bool RaiseError = true) {
+    internal static bool MELRADEX_MsgToken(ulong Token, bool RaiseError = true) {
         byte[] bAssemblyPublicKey;
         ulong rPublicKey = 0;
         // Verify priliminary check to make sure the assembly is signed correctly
@@ -288,7 +284,7 @@ static class SPIBaseSource {
 
     // Extract version number of the calling assembly.
     // Detailed version includes information after the + sign.
-    internal static string SPI_ProductVersion() {
+    internal static string MELRADEX_ProductVersion() {
         string rVal;
 
         try {
@@ -300,12 +296,12 @@ static class SPIBaseSource {
                 rVal = rVal.Substring(0, iPlus);
             }
         } catch (Exception exception) {
-            // Reports only when an instance exists, because the cSPI getter calls this before one
+            // Reports only when an instance exists, because the cMELRADEX getter calls this before one
             // is assigned.
-            if (_cSPI != null) {
-                _cSPI.SPI_ErrAttach(0, "", false, -1, false,
-                                        SPIBase.EventSeverity.Error,
-                                        SPIBase.EventCategory.SystemError,
+            if (_cMELRADEX != null) {
+                _cMELRADEX.MELRADEX_ErrAttach(0, "", false, -1, false,
+                                        MELRADEXBase.EventSeverity.Error,
+                                        MELRADEXBase.EventCategory.SystemError,
                                         exception);
             }
             rVal = "(Unknown)";
@@ -314,15 +310,15 @@ static class SPIBaseSource {
     }
 
     // Extract version number of the executing assembly.
-    internal static string SPI_AssemblyFileVersion() {
+    internal static string MELRADEX_AssemblyFileVersion() {
         try {
             // Reads this library's own file version.
             return FileVersionInfo.GetVersionInfo(Assembly.GetExecutingAssembly().Location).FileVersion;
         } catch (Exception exception) {
-            if (_cSPI != null) {
-                _cSPI.SPI_ErrAttach(0, "", false, -1, false,
-                                        SPIBase.EventSeverity.Error,
-                                        SPIBase.EventCategory.SystemError,
+            if (_cMELRADEX != null) {
+                _cMELRADEX.MELRADEX_ErrAttach(0, "", false, -1, false,
+                                        MELRADEXBase.EventSeverity.Error,
+                                        MELRADEXBase.EventCategory.SystemError,
                                         exception);
             }
             return "";
@@ -330,18 +326,18 @@ static class SPIBaseSource {
     }
 
     /// <summary>
-    /// Goes through cSPI, so it creates the default instance if none exists. Buffered log lines for
+    /// Goes through cMELRADEX, so it creates the default instance if none exists. Buffered log lines for
     /// all threads are flushed only when the thread's recorded exception is Alert or more severe.
     /// </summary>
-    internal static SPIException SPI_AssertErrAttach(Exception Exception, string Desc = "", string Suffix = "") {
-        cSPI.SPI_ErrAttach(0, Desc, false, -1, false,
-                                           SPIBase.EventSeverity.Error,
-                                           SPIBase.EventCategory.SystemError,
+    internal static MELRADEXException MELRADEX_AssertErrAttach(Exception Exception, string Desc = "", string Suffix = "") {
+        cMELRADEX.MELRADEX_ErrAttach(0, Desc, false, -1, false,
+                                           MELRADEXBase.EventSeverity.Error,
+                                           MELRADEXBase.EventCategory.SystemError,
                                            Exception,
                                            Suffix);
-        SPIException rException = cSPI.SPI_ThreadException;
-        if (rException.EventSeverity >= SPIBase.EventSeverity.Alert) {
-            cSPI.cSPILog.FlushBufferedLinesAllThreads();
+        MELRADEXException rException = cMELRADEX.MELRADEX_ThreadException;
+        if (rException.EventSeverity >= MELRADEXBase.EventSeverity.Alert) {
+            cMELRADEX.cMELRADEXLog.FlushBufferedLinesAllThreads();
         }
         return rException;
 
@@ -360,19 +356,19 @@ static class SPIBaseSource {
     public static string AppPath {
         get {
             if (string.IsNullOrWhiteSpace(_AppPath)) {
-                _AppPath = cSPI.SPI_GetAppPath();
-                if (cSPI.DebugMode) {
-                    switch (cSPI.SPI_ProductId) {
-                        case SPIBase.ProductIds.SureSync50:
-                        case SPIBase.ProductIds.SureSync53:
-                        case SPIBase.ProductIds.SureSync54:
-                        case SPIBase.ProductIds.SureSync55:
-                        case SPIBase.ProductIds.SureSync56:
+                _AppPath = cMELRADEX.MELRADEX_GetAppPath();
+                if (cMELRADEX.DebugMode) {
+                    switch (cMELRADEX.MELRADEX_ProductId) {
+                        case MELRADEXBase.ProductIds.SureSync50:
+                        case MELRADEXBase.ProductIds.SureSync53:
+                        case MELRADEXBase.ProductIds.SureSync54:
+                        case MELRADEXBase.ProductIds.SureSync55:
+                        case MELRADEXBase.ProductIds.SureSync56:
                             _AppPath = @"C:\Program Files (x86)\BravaDor\SureSync 9\";
                             break;
-                        case SPIBase.ProductIds.SureSyncMFT:
-                        case SPIBase.ProductIds.SureSyncMFTDemo:
-                        case SPIBase.ProductIds.SureSyncMFT90:
+                        case MELRADEXBase.ProductIds.SureSyncMFT:
+                        case MELRADEXBase.ProductIds.SureSyncMFTDemo:
+                        case MELRADEXBase.ProductIds.SureSyncMFT90:
                             _AppPath = @"C:\Program Files (x86)\BravaDor\SureSync MFT\";
                             break;
                     }

@@ -1,8 +1,8 @@
 using System;
 using System.Text;
 using System.Data;
-using SPIStdBaseLib;
-using SPIBaseLib = SPIStdBaseLib.SPIBase;
+using MELRADEXStdBaseLib;
+using MELRADEXBaseLib = MELRADEXStdBaseLib.MELRADEXBase;
 
 /////////////////////////////////////////////////////////////////////////
 // Module:          NorriVik4
@@ -49,7 +49,7 @@ static class DataHelper {
                     if (Convert.IsDBNull(Row[dc.Ordinal, DataRowVersion.Original])) {
                         sbDisplay.Append("<DBNull>");
                     } else {
-                        sbDisplay.Append(SPIBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
+                        sbDisplay.Append(MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
                     }
                 } else if (Convert.IsDBNull(Row[dc.Ordinal])) {
                     sbDisplay.Append("<DBNull>");
@@ -59,16 +59,16 @@ static class DataHelper {
                         !Convert.IsDBNull(Row[dc.Ordinal, DataRowVersion.Original])
                          ) {
                         sbDisplay.Append(", Original=");
-                        sbDisplay.Append(SPIBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
+                        sbDisplay.Append(MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
                     }
                 } else {
-                    sbDisplay.Append(SPIBaseLib.DisplayObject(Row[dc.Ordinal]));
+                    sbDisplay.Append(MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal]));
                     if (Row.RowState == DataRowState.Modified && Row.HasVersion(DataRowVersion.Original)) {
                         if (Convert.IsDBNull(Row[dc.Ordinal, DataRowVersion.Original])) {
                             sbDisplay.Append(", Original=<DBNull>");
-                        } else if (SPIBaseLib.DisplayObject(Row[dc.Ordinal]) != SPIBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original])) {
+                        } else if (MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal]) != MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original])) {
                             sbDisplay.Append(", Original=");
-                            sbDisplay.Append(SPIBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
+                            sbDisplay.Append(MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
                         }
                     }
                 }
@@ -76,7 +76,7 @@ static class DataHelper {
             }
             rDisplay = sbDisplay.ToString();
         } catch (Exception Exception) {
-            SPIBaseSource.SPI_AssertErrAttach(Exception);
+            MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
         }
         return rDisplay;
@@ -93,7 +93,7 @@ static class DataHelper {
             }
             rDisplay = sbDisplay.ToString();
         } catch (Exception Exception) {
-            SPIBaseSource.SPI_AssertErrAttach(Exception);
+            MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
         }
         return rDisplay;
@@ -132,7 +132,7 @@ static class DataHelper {
             }
             rDisplay = sbDisplay.ToString();
         } catch (Exception Exception) {
-            SPIBaseSource.SPI_AssertErrAttach(Exception);
+            MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
         }
         return rDisplay;
@@ -160,7 +160,7 @@ static class DataHelper {
             }
             rDisplay = sbDisplay.ToString();
         } catch (Exception Exception) {
-            SPIBaseSource.SPI_AssertErrAttach(Exception);
+            MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
         }
         return rDisplay;
@@ -179,7 +179,7 @@ static class DataHelper {
             }
             rDisplay = ssbDisplay.ToString();
         } catch (Exception Exception) {
-            SPIBaseSource.SPI_AssertErrAttach(Exception);
+            MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
         }
         return rDisplay;
@@ -203,7 +203,7 @@ static class DataHelper {
                 iDisplayCnt++;
             }
         } catch (Exception Exception) {
-            SPIBaseSource.SPI_AssertErrAttach(Exception);
+            MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
         }
     }
@@ -221,7 +221,7 @@ static class DataHelper {
                 DestRow[dc.ColumnName] = SourceRow[dc];
             }
         } catch (Exception Exception) {
-            SPIBaseSource.SPI_AssertErrAttach(Exception);
+            MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
         }
     } // End of CopyDataRow
@@ -244,7 +244,7 @@ static class DataHelper {
                 }
             }
         } catch (Exception Exception) {
-            SPIBaseSource.SPI_AssertErrAttach(Exception);
+            MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
         }
     } // End of CopyDataTable
@@ -275,8 +275,8 @@ static class DataHelper {
                 }
             }
 
-            if (SPIBaseSource.IsSPICommonInitialized && SPIBaseSource.cSPI.cSPILog.LogIsActive) {
-                SPIBaseSource.cSPI.cSPILog.InsertMsg(string.Format("AdjustTimeValues altered {0} values for table={1}", iAdjustCount, Table.TableName), true, true);
+            if (MELRADEXCommonSource.IsMELRADEXCommonInitialized && MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.LogIsActive) {
+                MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg(string.Format("AdjustTimeValues altered {0} values for table={1}", iAdjustCount, Table.TableName), true, true);
             }
         }
     }
@@ -295,16 +295,16 @@ static class DataHelper {
     /// </summary>
     public static TimeSpan FindAdjustTime(DataTable Table) {
         TimeSpan rTimeDelta;
-        DateTime dtHigh = SPIStdBaseLib.SPIBase.DBDateZero.AddDays(1);
-        DateTime dtLow = SPIStdBaseLib.SPIBase.DBDateZero.AddDays(-1);
+        DateTime dtHigh = MELRADEXStdBaseLib.MELRADEXBase.DBDateZero.AddDays(1);
+        DateTime dtLow = MELRADEXStdBaseLib.MELRADEXBase.DBDateZero.AddDays(-1);
         rTimeDelta = TimeSpan.Zero;
         foreach (DataRow drTemp in Table.Rows) {
             if (drTemp.RowState != DataRowState.Deleted) {
                 foreach (DataColumn dc in Table.Columns) {
                     if (!Convert.IsDBNull(drTemp[dc.Ordinal]) && dc.DataType == typeof(DateTime)) {
                         DateTime dt = Convert.ToDateTime(drTemp[dc]);
-                        if (dt <= dtHigh && dt >= dtLow && dt != SPIStdBaseLib.SPIBase.DBDateZero) {
-                            rTimeDelta = dt - SPIStdBaseLib.SPIBase.DBDateZero;
+                        if (dt <= dtHigh && dt >= dtLow && dt != MELRADEXStdBaseLib.MELRADEXBase.DBDateZero) {
+                            rTimeDelta = dt - MELRADEXStdBaseLib.MELRADEXBase.DBDateZero;
                             break;
                         }
                     }
@@ -312,8 +312,8 @@ static class DataHelper {
             }
         }
 
-        if (SPIBaseSource.IsSPICommonInitialized && SPIBaseSource.cSPI.cSPILog.LogIsActive && rTimeDelta != TimeSpan.Zero) {
-            SPIBaseSource.cSPI.cSPILog.InsertMsg(string.Format("FindAdjustTime computed as {0} minutes from table={1}", rTimeDelta.TotalMinutes, Table.TableName), true, true);
+        if (MELRADEXCommonSource.IsMELRADEXCommonInitialized && MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.LogIsActive && rTimeDelta != TimeSpan.Zero) {
+            MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg(string.Format("FindAdjustTime computed as {0} minutes from table={1}", rTimeDelta.TotalMinutes, Table.TableName), true, true);
         }
         return rTimeDelta;
     }
@@ -358,8 +358,8 @@ static class DataHelper {
                 }
             }
         }
-        if (SPIBaseSource.IsSPICommonInitialized && SPIBaseSource.cSPI.cSPILog.LogIsActive) {
-            SPIBaseSource.cSPI.cSPILog.InsertMsg(string.Format("AdjustTimeValues altered {0} values for table={1}", iAdjustCount, Table.TableName), true, true);
+        if (MELRADEXCommonSource.IsMELRADEXCommonInitialized && MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.LogIsActive) {
+            MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg(string.Format("AdjustTimeValues altered {0} values for table={1}", iAdjustCount, Table.TableName), true, true);
         }
     }
 
