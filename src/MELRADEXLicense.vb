@@ -1016,7 +1016,7 @@ Public Class MELRADEXLicense
     Public Function ExecuteServiceRequest(ByVal RequestDB As DBLicense, ByRef SignedLicense As String) As DBLicense
 
         Dim ndb As DBLicense
-        Dim LicServ As MELRADEXLicServ.MELRADEXLicenseService = Nothing
+        Dim LicServ As MELRADEXLicServ.MELRADEXLicenseServiceSoapClient = Nothing
         Try
             SignedLicense = ""
             LicServ = ConnectToLicenseService()
@@ -1088,7 +1088,7 @@ Public Class MELRADEXLicense
             Throw
         Finally
             If LicServ IsNot Nothing Then
-                LicServ.Dispose()
+                CType(LicServ, IDisposable).Dispose()
                 LicServ = Nothing
             End If
         End Try
@@ -2241,10 +2241,10 @@ Public Class MELRADEXLicense
 
             Dim NumServers As Integer = (From a In ActMachList
                                          Where a.IsValid
-                                         Select a.ServerCount).Sum
+                                         Select CInt(a.ServerCount)).Sum
             Dim NumWorkstations As Integer = (From a In ActMachList
                                               Where a.IsValid
-                                              Select a.WorkstationCount).Sum
+                                              Select CInt(a.WorkstationCount)).Sum
 
             If ServerTot > 0 AndAlso WorkstationTot > 0 Then
                 Msg.AppendLine(String.Format(MELRADEX_Msg(6882), NumServers, ServerTot, NumWorkstations, WorkstationTot, ProductsRow.ProductFullName) & vbTab)
@@ -2563,9 +2563,9 @@ Public Class MELRADEXLicense
 
     End Sub
 
-    Private Function ConnectToLicenseService() As MELRADEXLicServ.MELRADEXLicenseService
+    Private Function ConnectToLicenseService() As MELRADEXLicServ.MELRADEXLicenseServiceSoapClient
 
-        Dim LicServ As New MELRADEXLicServ.MELRADEXLicenseService
+        Dim LicServ As MELRADEXLicServ.MELRADEXLicenseServiceSoapClient = Nothing
         Dim LicServEnvironmentUrl As String() = {"https://licserv.example/",
                                               "http://licserv.example/"}
 
@@ -2573,12 +2573,13 @@ Public Class MELRADEXLicense
         Dim NdxUrlCnt As Integer
         For NdxUrlCnt = 0 To LicServEnvironmentUrl.Length - 1
             Try
-                LicServ.Url = LicServEnvironmentUrl(NdxUrlCnt) & "MELRADEXLicenseService.asmx"
+                LicServ = New MELRADEXLicServ.MELRADEXLicenseServiceSoapClient(MELRADEXLicServ.MELRADEXLicenseServiceSoapClient.EndpointConfiguration.MELRADEXLicenseServiceSoap, LicServEnvironmentUrl(NdxUrlCnt) & "MELRADEXLicenseService.asmx")
+                If LicServ.Endpoint.Address.Uri.Scheme = Uri.UriSchemeHttp Then CType(LicServ.Endpoint.Binding, BasicHttpBinding).Security.Mode = BasicHttpSecurityMode.None
 
-                LicServ.UseDefaultCredentials = True
-                LicServ.Proxy = System.Net.WebRequest.DefaultWebProxy
+                LicServ.ClientCredentials.Windows.ClientCredential = System.Net.CredentialCache.DefaultNetworkCredentials
+                CType(LicServ.Endpoint.Binding, BasicHttpBinding).UseDefaultWebProxy = True
                 If cMELRADEX.DebugMode Then
-                    LicServ.Timeout = -1 'no timeout while debugging
+                    LicServ.Endpoint.Binding.SendTimeout = TimeSpan.MaxValue 'no timeout while debugging
                 End If
 
                 '  Check that the service is accessible on this host
@@ -2612,7 +2613,7 @@ Public Class MELRADEXLicense
                     ) _
             As Generic.List(Of ProductVersionInfo)
         Dim Ret As Generic.List(Of ProductVersionInfo)
-        Dim LicServ As MELRADEXLicServ.MELRADEXLicenseService = Nothing
+        Dim LicServ As MELRADEXLicServ.MELRADEXLicenseServiceSoapClient = Nothing
         Ret = Nothing
 
         Dim ModProc As Integer
@@ -2622,7 +2623,7 @@ Public Class MELRADEXLicense
             If ProductIntId = 0 Then ProductIntId = cMELRADEX.MELRADEX_ProductId
             LicServ = ConnectToLicenseService()
 
-            Dim PVIArray() As MELRADEXLicServ.ProductVersionInfo = LicServ.GetProductVersions(CInt(ProductIntId))
+            Dim PVIArray As List(Of MELRADEXLicServ.ProductVersionInfo) = LicServ.GetProductVersions(CInt(ProductIntId))
             Ret = New List(Of ProductVersionInfo)
             For Each PVI As MELRADEXLicServ.ProductVersionInfo In PVIArray
                 Dim PII As New ProductVersionInfo
@@ -2644,7 +2645,7 @@ Public Class MELRADEXLicense
             Throw
         Finally
             If LicServ IsNot Nothing Then
-                LicServ.Dispose()
+                CType(LicServ, IDisposable).Dispose()
                 LicServ = Nothing
             End If
             cMELRADEX.MELRADEXExit(ModProc)

@@ -34,6 +34,8 @@ Public Class CommonSourceTests
 
     <Fact>
     Public Sub MsgTokenRefusesThisBuild()
-        Assert.ThrowsAny(Of Exception)(Function() MELRADEXCommonSource.MELRADEX_MsgToken(15335191286947571110UL, True))
+        Dim Refusal = Assert.ThrowsAny(Of Exception)(Function() MELRADEXCommonSource.MELRADEX_MsgToken(15335191286947571110UL, True))
+
+        Assert.Contains("MELRADEX_MsgToken", Refusal.StackTrace)
     End Sub
 End Class

@@ -11,3 +11,23 @@ Friend Module TestBase
         Return Instance
     End Function
 End Module
+
+''' <summary>
+''' The licence object behind its checks (PLAN.md): taken without its constructor, whose assembly-token check refuses
+''' this build, and handed the licence dataset and org id that LoadLicenseString would have set.
+''' </summary>
+Friend Module Behind
+    Friend Function LicenceObject(Optional PrimaryLicence As DBLicense = Nothing) As MELRADEXLicense
+        Assert.Same(Base, MELRADEXCommonSource.cMELRADEX)
+        Dim Licence = CType(Runtime.CompilerServices.RuntimeHelpers.GetUninitializedObject(GetType(MELRADEXLicense)), MELRADEXLicense)
+        If PrimaryLicence IsNot Nothing Then
+            SetField(Licence, "m_PrimaryLicenseDB", PrimaryLicence)
+            SetField(Licence, "m_LicensedOrgId", CInt(PrimaryLicence.LicensePackages(0).OrgId))
+        End If
+        Return Licence
+    End Function
+
+    Private Sub SetField(Licence As MELRADEXLicense, Name As String, Value As Object)
+        GetType(MELRADEXLicense).GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Licence, Value)
+    End Sub
+End Module

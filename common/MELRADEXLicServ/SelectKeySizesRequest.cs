@@ -1,29 +1,29 @@
-namespace NorriVik.SPILicServ {
+namespace NorriVik.MELRADEXLicServ {
 
     [System.Diagnostics.DebuggerStepThrough]
     [System.CodeDom.Compiler.GeneratedCode("Microsoft.Tools.ServiceModel.Svcutil", "2.1.0")]
-    [System.ServiceModel.MessageContract(WrapperName = "SelectKeySizes", WrapperNamespace = "http://SPILicServ.BravaDor.example/", IsWrapped = true)]
+    [System.ServiceModel.MessageContract(WrapperName = "SelectKeySizes", WrapperNamespace = "http://MELRADEXLicServ.BravaDor.com/", IsWrapped = true)]
     public class SelectKeySizesRequest {
 
-        [System.ServiceModel.MessageBodyMember(Namespace = "http://SPILicServ.BravaDor.example/", Order = 0)]
+        [System.ServiceModel.MessageBodyMember(Namespace = "http://MELRADEXLicServ.BravaDor.com/", Order = 0)]
         public int AsymKeySizeMin;
 
-        [System.ServiceModel.MessageBodyMember(Namespace = "http://SPILicServ.BravaDor.example/", Order = 1)]
+        [System.ServiceModel.MessageBodyMember(Namespace = "http://MELRADEXLicServ.BravaDor.com/", Order = 1)]
         public int AsymKeySizeStep;
 
-        [System.ServiceModel.MessageBodyMember(Namespace = "http://SPILicServ.BravaDor.example/", Order = 2)]
+        [System.ServiceModel.MessageBodyMember(Namespace = "http://MELRADEXLicServ.BravaDor.com/", Order = 2)]
         public int AsymKeySize;
 
-        [System.ServiceModel.MessageBodyMember(Namespace = "http://SPILicServ.BravaDor.example/", Order = 3)]
+        [System.ServiceModel.MessageBodyMember(Namespace = "http://MELRADEXLicServ.BravaDor.com/", Order = 3)]
         public Provider SymmetricProvider;
 
-        [System.ServiceModel.MessageBodyMember(Namespace = "http://SPILicServ.BravaDor.example/", Order = 4)]
+        [System.ServiceModel.MessageBodyMember(Namespace = "http://MELRADEXLicServ.BravaDor.com/", Order = 4)]
         public int SymmetricKeySizeMin;
 
-        [System.ServiceModel.MessageBodyMember(Namespace = "http://SPILicServ.BravaDor.example/", Order = 5)]
+        [System.ServiceModel.MessageBodyMember(Namespace = "http://MELRADEXLicServ.BravaDor.com/", Order = 5)]
         public int SymmetricKeySizeStep;
 
-        [System.ServiceModel.MessageBodyMember(Namespace = "http://SPILicServ.BravaDor.example/", Order = 6)]
+        [System.ServiceModel.MessageBodyMember(Namespace = "http://MELRADEXLicServ.BravaDor.com/", Order = 6)]
         public int SymmetricKeySize;
 
         public SelectKeySizesRequest() {
