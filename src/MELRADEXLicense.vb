@@ -2131,7 +2131,7 @@ Public Class MELRADEXLicense
         Dim Licenses As New Generic.List(Of DBLicense.LicensesRow)
         Dim Activations As New Generic.List(Of DBLicense.ActivationsRow)
 
-        For Each lrecord As DBLicense.LicensesRow In LicenseDB.Licenses.Rows
+        For Each lrecord As DBLicense.LicensesRow In LicenseRows
             With lrecord
                 If .RowState <> DataRowState.Deleted AndAlso .IsValid Then
                     '  Only the primary product when formatting the primary license

@@ -56,3 +56,11 @@ Friend Module LicenceData
                                                 0, 0, 0, New Date(2026, 2, 1), Expiration, 0, "tester", "tester", New Date(2026, 3, 1))
     End Function
 End Module
+
+Friend Module LicenceXml
+    Friend Function ReadLicence(Xml As String) As DBLicense
+        Dim db As New DBLicense
+        db.ReadXml(New IO.StringReader(Xml))
+        Return db
+    End Function
+End Module

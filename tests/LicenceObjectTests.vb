@@ -8,12 +8,14 @@ Public Class LicenceObjectTests
     End Sub
 
     <Fact>
-    Public Sub LoadLicenseStringRefusesAtItsTokenCheck()
+    Public Sub LoadingALicenceRefusesAtTheTokenCheck()
         Dim Licence = LicenceObject()
         Dim Xml As String = NewLicenceDB(ProductIds.SPSQL).GetXml
 
         Assert.Contains("MELRADEX_MsgToken", Assert.ThrowsAny(Of Exception)(Function() Licence.LoadLicenseString(Xml)).StackTrace)
         Assert.Contains("MELRADEX_MsgToken", Assert.ThrowsAny(Of Exception)(Function() Licence.LoadLicenseString2(Xml)).StackTrace)
+        Assert.Contains("MELRADEX_MsgToken", Assert.ThrowsAny(Of Exception)(
+                        Sub() Licence.LoadLicenses("licence.xml", "temp.xml", "trial.xml", Base.SharedDataFolderForProductVersion & "audit.xml")).StackTrace)
 
         Assert.Null(Licence.LicenseSummaries)
         Assert.Null(Licence.PrimaryLicenseXML)

@@ -5,7 +5,11 @@
 Friend Module TestBase
     Friend ReadOnly Base As MELRADEXBase = Install(New MELRADEXBase("NorriVik4Tests", ProductIds.SPSQL, "4.0.0", "4.0.0.0", False))
 
+    ''' <summary>The product's shared data folder, where the licence files go, is a temporary folder of the tests' own, removed when they end.</summary>
     Private Function Install(Instance As MELRADEXBase) As MELRADEXBase
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "NorriVik4Tests-" & Guid.NewGuid.ToString("N"))
+        Instance.SharedDataFolderForProductVersion = Folder
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If IO.Directory.Exists(Folder) Then IO.Directory.Delete(Folder, True)
         MELRADEXCommonSource.cMELRADEX = Nothing
         MELRADEXCommonSource.cMELRADEX = Instance
         Return Instance
@@ -14,13 +18,15 @@ End Module
 
 ''' <summary>
 ''' The licence object behind its checks (PLAN.md): taken without its constructor, whose assembly-token check refuses
-''' this build, and handed the licence dataset and org id that LoadLicenseString would have set.
+''' this build, and handed the licence string, dataset and org id that LoadLicenseString would have set.
 ''' </summary>
 Friend Module Behind
     Friend Function LicenceObject(Optional PrimaryLicence As DBLicense = Nothing) As MELRADEXLicense
         Assert.Same(Base, MELRADEXCommonSource.cMELRADEX)
         Dim Licence = CType(Runtime.CompilerServices.RuntimeHelpers.GetUninitializedObject(GetType(MELRADEXLicense)), MELRADEXLicense)
         If PrimaryLicence IsNot Nothing Then
+            PrimaryLicence.AcceptChanges()
+            SetField(Licence, "m_PrimaryLicenseString", PrimaryLicence.GetXml)
             SetField(Licence, "m_PrimaryLicenseDB", PrimaryLicence)
             SetField(Licence, "m_LicensedOrgId", CInt(PrimaryLicence.LicensePackages(0).OrgId))
         End If
