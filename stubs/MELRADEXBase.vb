@@ -77,7 +77,6 @@ Namespace MELRADEXStdBaseLib
             m_ProductVersion = ProductVersion
             Me.DebugMode = DebugMode
             cMELRADEXLog = New MELRADEXLog(Me, DebugMode)
-            cMELRADEXLog.InsertMsg($"{Name} {ProductId} ProductVersion={ProductVersion} FileVersion={FileVersion}", True, True)
         End Sub
 
         ''' <summary>
@@ -231,7 +230,7 @@ Namespace MELRADEXStdBaseLib
                 SyncLock Me
                     If m_Writer Is Nothing Then
                         Directory.CreateDirectory(m_Base.SharedDataFolderForProductVersion)
-                        m_Writer = New StreamWriter(m_Base.SharedDataFolderForProductVersion & m_Base.m_Name & ".log", True)
+                        m_Writer = New StreamWriter(m_Base.SharedDataFolderForProductVersion & m_Base.m_Name & ".log", True) With {.AutoFlush = True}
                     End If
                     If TimeStamp Then m_Writer.Write($"{Date.Now:yyyy-MM-dd HH:mm:ss.fff} ")
                     If ThreadId Then m_Writer.Write($"[{Environment.CurrentManagedThreadId}] ")
