@@ -2,6 +2,29 @@ Public Class TempLicenceTests
 
     Private Shared ReadOnly ThisMachine As String = Environment.MachineName
 
+    ''' <summary>A licence of two servers and five workstations of the organisation.</summary>
+    Private Shared Function ServerLicence(Optional Organisation As String = OrgId) As DBLicense
+        Dim db = NewLicenceDB(ProductIds.SPSQL)
+        db.LicensePackages(0).OrgId = Organisation
+        AddLicence(db, ProductIds.SPSQL, 2, 5)
+        Return db
+    End Function
+
+    ''' <summary>The licence object of the licence, with its temp licence made.</summary>
+    Private Shared Function WithTempLicence(db As DBLicense) As MELRADEXLicense
+        Dim Licence = LicenceObject(db)
+        Licence.CreateTempLicenseDB("")
+        Return Licence
+    End Function
+
+    ''' <summary>The temp licence after three units were counted and this machine took a server seat.</summary>
+    Private Shared Function SavedTempLicence(Licence As MELRADEXLicense) As String
+        Licence.IncrementLicenseUsage(ProductIds.SPSQL, 3)
+        Licence.UseLicense(True)
+        Licence.SaveLicenseChanges(False, 0, 0)
+        Return Licence.TempLicenseXML
+    End Function
+
     <Fact>
     Public Sub CreateTempLicenseDBKeepsTheValidLicencesWithClearedCounters()
         Dim db = NewLicenceDB(ProductIds.SPSQL)
@@ -27,10 +50,7 @@ Public Class TempLicenceTests
 
     <Fact>
     Public Sub TempLicenseXMLIsSignedWithTheKeyItCarries()
-        Dim db = NewLicenceDB(ProductIds.SPSQL)
-        AddLicence(db, ProductIds.SPSQL, 2, 5)
-        Dim Licence = LicenceObject(db)
-        Licence.CreateTempLicenseDB("")
+        Dim Licence = WithTempLicence(ServerLicence())
         Licence.UseLicense(True)
         Assert.True(Licence.LicenseSummary(ProductIds.SPSQL).UpdatePending)
 
@@ -49,8 +69,7 @@ Public Class TempLicenceTests
         Dim db = NewLicenceDB(ProductIds.SPSQL)
         Dim First = AddLicence(db, ProductIds.SPSQL, 0, 5)
         Dim Second = AddLicence(db, ProductIds.SPSQL, 0, 1)
-        Dim Licence = LicenceObject(db)
-        Licence.CreateTempLicenseDB("")
+        Dim Licence = WithTempLicence(db)
         Licence.IncrementLicenseUsage(ProductIds.SPSQL, 5, 2)
         Licence.UseLicense(False)
         Dim Unsaved As Boolean, Activated, NeedActivation As Integer
@@ -75,14 +94,9 @@ Public Class TempLicenceTests
 
     <Fact>
     Public Sub CreateTempLicenseDBMergesASavedTempLicenceBack()
-        Dim db = NewLicenceDB(ProductIds.SPSQL)
-        AddLicence(db, ProductIds.SPSQL, 2, 5)
-        Dim Saved = LicenceObject(db)
-        Saved.CreateTempLicenseDB("")
-        Saved.IncrementLicenseUsage(ProductIds.SPSQL, 3)
-        Saved.UseLicense(True)
-        Saved.SaveLicenseChanges(False, 0, 0)
-        Dim TempXml As String = Saved.TempLicenseXML
+        Dim db = ServerLicence()
+        Dim Saved = WithTempLicence(db)
+        Dim TempXml As String = SavedTempLicence(Saved)
 
         Dim Licence = LicenceObject(db)
         Licence.CreateTempLicenseDB(TempXml)
@@ -98,19 +112,10 @@ Public Class TempLicenceTests
 
     <Fact>
     Public Sub CreateTempLicenseDBIgnoresATempLicenceOfAnotherOrganisation()
-        Dim Other = NewLicenceDB(ProductIds.SPSQL)
-        Other.LicensePackages(0).OrgId = "77"
-        AddLicence(Other, ProductIds.SPSQL, 2, 5)
-        Dim OtherLicence = LicenceObject(Other)
-        OtherLicence.CreateTempLicenseDB("")
-        OtherLicence.IncrementLicenseUsage(ProductIds.SPSQL, 3)
-        OtherLicence.UseLicense(True)
-        OtherLicence.SaveLicenseChanges(False, 0, 0)
-        Dim db = NewLicenceDB(ProductIds.SPSQL)
-        AddLicence(db, ProductIds.SPSQL, 2, 5)
-        Dim Licence = LicenceObject(db)
+        Dim OtherTempXml As String = SavedTempLicence(WithTempLicence(ServerLicence("77")))
+        Dim Licence = LicenceObject(ServerLicence())
 
-        Licence.CreateTempLicenseDB(OtherLicence.TempLicenseXML)
+        Licence.CreateTempLicenseDB(OtherTempXml)
 
         Assert.Equal(0D, Licence.LicenseSummary(ProductIds.SPSQL).Limit1TotalCurrent)
         Assert.Null(Licence.LicenseSummary(ProductIds.SPSQL).ActiveMachines)
@@ -118,10 +123,7 @@ Public Class TempLicenceTests
 
     <Fact>
     Public Sub CreateTempLicenseDBRefusesATempLicenceWithABrokenSignature()
-        Dim db = NewLicenceDB(ProductIds.SPSQL)
-        AddLicence(db, ProductIds.SPSQL, 2, 5)
-        Dim Licence = LicenceObject(db)
-        Licence.CreateTempLicenseDB("")
+        Dim Licence = WithTempLicence(ServerLicence())
         Dim Altered As String = Licence.TempLicenseXML.Replace("<ServerCount>2<", "<ServerCount>9<")
 
         Dim Refusal = Assert.Throws(Of MELRADEXException)(Function() Licence.CreateTempLicenseDB(Altered))
@@ -131,10 +133,7 @@ Public Class TempLicenceTests
 
     <Fact>
     Public Sub SaveLicenseChangesToFileWritesTheLicenceTempAndAuditFilesWhenChanged()
-        Dim db = NewLicenceDB(ProductIds.SPSQL)
-        AddLicence(db, ProductIds.SPSQL, 2, 5)
-        Dim Licence = LicenceObject(db)
-        Licence.CreateTempLicenseDB("")
+        Dim Licence = WithTempLicence(ServerLicence())
         Dim Folder As String = Base.SharedDataFolderForProductVersion
         Dim Audit As String = IO.Path.Combine(Folder, "audit.xml")
         Assert.False(Licence.SaveLicenseChangesToFile("licence.xml", "temp.xml", Audit))
