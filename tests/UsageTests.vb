@@ -2,8 +2,13 @@ Public Class UsageTests
 
     Private Shared ReadOnly ThisMachine As String = Environment.MachineName
 
-    ''' <summary>The licence object with its temp licence made and the seat totals LoadLicenseString would have summed.</summary>
-    Private Shared Function InUse(db As DBLicense, Servers As Integer, Workstations As Integer) As MELRADEXLicense
+    ''' <summary>
+    ''' The licence object of one licence of the seats, with its temp licence made and the seat totals
+    ''' that LoadLicenseString would have summed.
+    ''' </summary>
+    Private Shared Function InUse(Servers As Integer, Workstations As Integer, Optional ActivationRequired As Boolean = False) As MELRADEXLicense
+        Dim db = NewLicenceDB(ProductIds.SPSQL)
+        AddLicence(db, ProductIds.SPSQL, Servers, Workstations, ActivationRequired:=ActivationRequired)
         Dim Licence = LicenceObject(db)
         Licence.CreateTempLicenseDB("")
         Licence.LicenseSummary(ProductIds.SPSQL).Servers = Servers
@@ -13,9 +18,7 @@ Public Class UsageTests
 
     <Fact>
     Public Sub UseLicenseTakesAServerSeatForThisMachine()
-        Dim db = NewLicenceDB(ProductIds.SPSQL)
-        AddLicence(db, ProductIds.SPSQL, 2, 0)
-        Dim Licence = InUse(db, 2, 0)
+        Dim Licence = InUse(2, 0)
 
         Licence.UseLicense(True)
 
@@ -30,9 +33,7 @@ Public Class UsageTests
 
     <Fact>
     Public Sub UseLicenseGetsNoWorkstationSeatWhenOthersHoldMoreThanAll()
-        Dim db = NewLicenceDB(ProductIds.SPSQL)
-        AddLicence(db, ProductIds.SPSQL, 0, 1)
-        Dim Licence = InUse(db, 0, 1)
+        Dim Licence = InUse(0, 1)
         Licence.IncrementLicenseUsage(ProductIds.SPSQL, 1, ComputerName:="HOST-A")
         Licence.IncrementLicenseUsage(ProductIds.SPSQL, 1, ComputerName:="HOST-B")
         For Each Other In Licence.LicenseSummary(ProductIds.SPSQL).ActiveMachines.Values
@@ -51,9 +52,7 @@ Public Class UsageTests
 
     <Fact>
     Public Sub UseLicenseWhereActivationIsRequiredLicensesForTheTemporaryActivationDays()
-        Dim db = NewLicenceDB(ProductIds.SPSQL)
-        AddLicence(db, ProductIds.SPSQL, 2, 0, ActivationRequired:=True)
-        Dim Licence = InUse(db, 2, 0)
+        Dim Licence = InUse(2, 0, ActivationRequired:=True)
         Dim Summary = Licence.LicenseSummary(ProductIds.SPSQL)
         Summary.ActivationRequired = True
         Summary.TempActivationDays = 5
