@@ -229,8 +229,9 @@ Namespace MELRADEXStdBaseLib
                 If Not LogIsActive Then Return
                 SyncLock Me
                     If m_Writer Is Nothing Then
-                        Directory.CreateDirectory(m_Base.SharedDataFolderForProductVersion)
-                        m_Writer = New StreamWriter(m_Base.SharedDataFolderForProductVersion & m_Base.m_Name & ".log", True) With {.AutoFlush = True}
+                        Dim Folder As String = m_Base.SharedDataFolderForProductVersion
+                        Directory.CreateDirectory(Folder)
+                        m_Writer = New StreamWriter(Folder & m_Base.m_Name & ".log", True) With {.AutoFlush = True}
                     End If
                     If TimeStamp Then m_Writer.Write($"{Date.Now:yyyy-MM-dd HH:mm:ss.fff} ")
                     If ThreadId Then m_Writer.Write($"[{Environment.CurrentManagedThreadId}] ")
