@@ -18,6 +18,7 @@ using MELRADEXStdBaseLib;
 static class MELRADEXCommonSource {
 
     private static readonly object m_LockTextResourceMgr = new object();
+    private static readonly object m_LockcMELRADEX = new object();
     private static ResourceManager m_TextResourceMgr;
     private static bool m_MELRADEX_MsgEnabled = true;
     private static bool m_MsgInit;
@@ -34,22 +35,26 @@ static class MELRADEXCommonSource {
     /// </summary>
     internal static MELRADEXBase cMELRADEX {
         get {
-            if (_cMELRADEX == null) {
-                _cMELRADEX = new MELRADEXBase("SPI", MELRADEXBase.ProductIds.None, MELRADEX_ProductVersion(), MELRADEX_AssemblyFileVersion(), false);
+            lock (m_LockcMELRADEX) {
+                if (_cMELRADEX == null) {
+                    _cMELRADEX = new MELRADEXBase("SPI", MELRADEXBase.ProductIds.None, MELRADEX_ProductVersion(), MELRADEX_AssemblyFileVersion(), false);
+                }
+                return _cMELRADEX;
             }
-            return _cMELRADEX;
         }
         set {
-            // Assigning null clears the instance, so the next read builds a new default one.
-            if (value == null || _cMELRADEX == null) {
-                _cMELRADEX = value;
-            } else if (value != _cMELRADEX) {
-                _cMELRADEX.cMELRADEXLog.InsertMsg(string.Format(
-                    "Attempt to change instance of MELRADEXBase from Instance={0} to {1} ignored. ",
-                    _cMELRADEX.InstanceId.ToString(),
-                    value.InstanceId.ToString()) +
-                    Environment.NewLine +
-                    MELRADEXBase.StackTrace(), true, true);
+            lock (m_LockcMELRADEX) {
+                // Assigning null clears the instance, so the next read builds a new default one.
+                if (value == null || _cMELRADEX == null) {
+                    _cMELRADEX = value;
+                } else if (value != _cMELRADEX) {
+                    _cMELRADEX.cMELRADEXLog.InsertMsg(string.Format(
+                        "Attempt to change instance of MELRADEXBase from Instance={0} to {1} ignored. ",
+                        _cMELRADEX.InstanceId.ToString(),
+                        value.InstanceId.ToString()) +
+                        Environment.NewLine +
+                        MELRADEXBase.StackTrace(), true, true);
+                }
             }
         }
     }
@@ -82,7 +87,7 @@ static class MELRADEXCommonSource {
             m_MsgInit = true;
             if (m_TextResourceMgr == null) {
                 foreach (string resourceName in Assembly.GetCallingAssembly().GetManifestResourceNames()) {
-                    if (resourceName.ToLower().EndsWith(".spitext.resources")) {
+                    if (resourceName.ToLowerInvariant().EndsWith(".spitext.resources")) {
                         m_TextResourceMgr = new ResourceManager(resourceName.Substring(0, resourceName.Length - (".resources").Length), Assembly.GetCallingAssembly());
                         break;
                     }
@@ -191,7 +196,7 @@ static class MELRADEXCommonSource {
     /// </summary>
     internal static string MELRADEX_Msg(int MsgNumber, params string[] Inserts) {
         string rLogMsg = "";
-        string rVal = "";
+        string rVal = null;
         try {
             ResourceManager MgrTemp = TextResourceMgr();
             if (MgrTemp != null) {
