@@ -22,7 +22,7 @@ Public Class MELRADEXLicense
     ''' Primary product of the license group. 
     ''' </summary>
     ''' <remarks></remarks>
-    Private m_PrimaryProductId As ProductIds = CType(0, ProductIds)
+    Private m_PrimaryProductId As ProductIds = ProductIds.None
     ''' <summary>
     ''' Product summary entries
     ''' </summary>
@@ -131,13 +131,13 @@ Public Class MELRADEXLicense
 
     Public ReadOnly Property PrimaryProductId As ProductIds
         Get
-            If m_PrimaryProductId = 0 Then
+            If m_PrimaryProductId = ProductIds.None Then
                 '  The primary product is zero only if the license is not in place
                 '    so make sure LicenseSummary is populated
                 If m_PrimaryLicenseDB Is Nothing OrElse m_PrimaryLicenseDB.LicenseGroups Is Nothing OrElse _
                         m_PrimaryLicenseDB.LicenseGroups.Rows.Count = 0 Then
                     '  ensure license summary is loaded
-                    Dim ls As MELRADEX_LicenseSummary = LicenseSummary(0)
+                    Dim ls As MELRADEX_LicenseSummary = LicenseSummary(ProductIds.None)
                 Else
                     m_PrimaryProductId = CType(m_PrimaryLicenseDB.LicenseGroups(0).PrimaryProductIntId, ProductIds)
                 End If
@@ -253,7 +253,7 @@ Public Class MELRADEXLicense
             If Not IsTempLicense Then
                 m_LicenseSummaries = New Generic.Dictionary(Of ProductIds, MELRADEX_LicenseSummary)
                 m_PrimaryLicenseString = LicenseString
-                m_PrimaryProductId = CType(0, ProductIds)
+                m_PrimaryProductId = ProductIds.None
             End If
 
             '  Load the license type structure from the string
@@ -478,7 +478,7 @@ Public Class MELRADEXLicense
                         End If
 
                         '  We must have at least one server or workstation
-                        If CShort(.ServerCount + .WorkstationCount) = 0 Then
+                        If .ServerCount + .WorkstationCount = 0 Then
                             Select Case cProductId
                                 Case ProductIds.PasswordPursuit, ProductIds.SPBigFileEdit, ProductIds.SPSQL
                                     .WorkstationCount = 1
@@ -808,33 +808,33 @@ Public Class MELRADEXLicense
 
             '  Load the temp license DB table from the string
             Dim sr As New System.IO.StringReader(TempLicenseString)
-            Dim llcrTempLicenseDB As New DBLicense
-            llcrTempLicenseDB.ReadXml(sr)
-            llcrTempLicenseDB.AcceptChanges()
+            Dim LoadedTempLicenseDB As New DBLicense
+            LoadedTempLicenseDB.ReadXml(sr)
+            LoadedTempLicenseDB.AcceptChanges()
 
             sr.Dispose()
             sr = Nothing
 
             '  Verify signature
             Dim crypto As New MELRADEXCrypto.Signing
-            If crypto.VerifyXMLSignature(TempLicenseString, llcrTempLicenseDB.LicensePackages(0).PublicKey) = False Then
+            If crypto.VerifyXMLSignature(TempLicenseString, LoadedTempLicenseDB.LicensePackages(0).PublicKey) = False Then
                 Throw New MELRADEXStdBaseLib.MELRADEXException(cMELRADEX, MELRADEX_Msg(4124), 0)
             End If
 
             '  Verify that the temp license OrgId matches the license OrgId
-            If (llcrTempLicenseDB.LicensePackages(0).OrgId <> m_LicensedOrgId.ToString()) Then
+            If (LoadedTempLicenseDB.LicensePackages(0).OrgId <> m_LicensedOrgId.ToString()) Then
                 If cMELRADEX.cMELRADEXLog.LogIsActive Then _
-                    cMELRADEX.cMELRADEXLog.InsertMsg($"Ignoring temporary license file for OrgId={llcrTempLicenseDB.LicensePackages(0).OrgId}. Perm OrgId={m_LicensedOrgId}", True, True)
+                    cMELRADEX.cMELRADEXLog.InsertMsg($"Ignoring temporary license file for OrgId={LoadedTempLicenseDB.LicensePackages(0).OrgId}. Perm OrgId={m_LicensedOrgId}", True, True)
                 Return
             End If
 
             '  If our structural date is invalid, set it to the current structural date
-            If llcrTempLicenseDB.LicensePackages(0).IsDBDateZeroNull = True Then _
-                llcrTempLicenseDB.LicensePackages(0).DBDateZero = DBDateZero
+            If LoadedTempLicenseDB.LicensePackages(0).IsDBDateZeroNull = True Then _
+                LoadedTempLicenseDB.LicensePackages(0).DBDateZero = DBDateZero
             '  If our structural date is different by > 1 minute, adjust dates
-            Dim tsDifference As TimeSpan = llcrTempLicenseDB.LicensePackages(0).DBDateZero - DBDateZero
+            Dim tsDifference As TimeSpan = LoadedTempLicenseDB.LicensePackages(0).DBDateZero - DBDateZero
             If Math.Abs(tsDifference.TotalMinutes) > 1 Then
-                AdjustTimeValues(tsDifference, llcrTempLicenseDB)
+                AdjustTimeValues(tsDifference, LoadedTempLicenseDB)
             End If
 
             '  Find all products that have an active trial license in the permanent license.
@@ -843,12 +843,12 @@ Public Class MELRADEXLicense
                                                           Select l.ProductId).Distinct.ToList
 
             ' Cycle through all the licensing information for this license
-            For Each LicenseRow As DBLicense.LicensesRow In llcrTempLicenseDB.Licenses.Rows
+            For Each LicenseRow As DBLicense.LicensesRow In LoadedTempLicenseDB.Licenses.Rows
                 '  To import licensing info, it needs the same org as the permanent license...
                 If CInt(LicenseRow.OrgId) = m_LicensedOrgId Then
                     Dim TargetLicenseRow As DBLicense.LicensesRow = m_TempLicenseDB.Licenses.FindByLicenseId(LicenseRow.LicenseId)
                     Dim ProductCanBeActivated As Boolean = AllProductsAllowingActivation.Contains(CType(LicenseRow.ProductIntId, ProductIds))
-                    Dim TempActivations As List(Of DBLicense.ActivationsRow) = (From a In llcrTempLicenseDB.Activations
+                    Dim TempActivations As List(Of DBLicense.ActivationsRow) = (From a In LoadedTempLicenseDB.Activations
                                                                                 Where a.LicenseId = LicenseRow.LicenseId AndAlso a.IsValid
                                                                                 Select a).ToList
 
@@ -857,7 +857,7 @@ Public Class MELRADEXLicense
                                 LicenseRow.IsTrial AndAlso LicenseRow.IsValid Then
                             '  A trial license with usage: add it to the temp license with cleared counters
                             TargetLicenseRow = m_TempLicenseDB.Licenses.NewLicensesRow
-                            CopyDataRow(llcrTempLicenseDB.Licenses, LicenseRow, TargetLicenseRow)
+                            CopyDataRow(LoadedTempLicenseDB.Licenses, LicenseRow, TargetLicenseRow)
                             m_TempLicenseDB.Licenses.AddLicensesRow(TargetLicenseRow)
                             TargetLicenseRow.Limit1Total = 0
                             TargetLicenseRow.Limit2Total = 0
@@ -926,7 +926,7 @@ Public Class MELRADEXLicense
                                             Dim ActivationLicense As DBLicense.LicensesRow = FindLicenseForTempActivation(ProductLicenses, .ServerCount, .WorkstationCount, .SystemIdValue1)
                                             If ActivationLicense IsNot Nothing Then
                                                 Dim NewActRow As DBLicense.ActivationsRow = m_TempLicenseDB.Activations.NewActivationsRow
-                                                CopyDataRow(llcrTempLicenseDB.Activations, TempActRow, NewActRow)
+                                                CopyDataRow(LoadedTempLicenseDB.Activations, TempActRow, NewActRow)
                                                 If ActivationLicense.Expiration > NewActRow.Expiration AndAlso NewActRow.Expiration <> DBDateZero Then
                                                     NewActRow.Expiration = ActivationLicense.Expiration
                                                 End If
@@ -1020,7 +1020,7 @@ Public Class MELRADEXLicense
         Try
             SignedLicense = ""
             LicServ = ConnectToLicenseService()
-            Dim crypto As New MELRADEXCrypto.Data
+            Dim ResponseData As New MELRADEXCrypto.Data
 
             Using cAsym As New MELRADEXCrypto.Asymmetric()
                 '  Set the license server public key
@@ -1047,7 +1047,7 @@ Public Class MELRADEXLicense
                     rcvdata.Bytes = LicServ.LicenseRequest(EncMsg)
 
                     '  Decipher the resulting text portion of the message response
-                    crypto = cSym.Decrypt(rcvdata)
+                    ResponseData = cSym.Decrypt(rcvdata)
                     ed.Clear()
                     cSymKey.Clear()
                     cSymIV.Clear()
@@ -1055,28 +1055,28 @@ Public Class MELRADEXLicense
             End Using
 
             '   Extract the signed license string from the response
-            Dim crypto2 As New MELRADEXCrypto.Signing
-            If crypto2.VerifyXMLSignature(crypto.Text, My.Resources.MELRADEXLicenseKeyPublic) = False Then
+            Dim crypto As New MELRADEXCrypto.Signing
+            If crypto.VerifyXMLSignature(ResponseData.Text, My.Resources.MELRADEXLicenseKeyPublic) = False Then
                 Throw New MELRADEXStdBaseLib.MELRADEXException(cMELRADEX, MELRADEX_Msg(4127), 0)
             End If
-            SignedLicense = crypto.Text
+            SignedLicense = ResponseData.Text
 
-            Dim sr As New System.IO.StringReader(crypto.Text)
+            Dim sr As New System.IO.StringReader(ResponseData.Text)
             ndb = New DBLicense
             ndb.ReadXml(sr)
-            crypto.Clear()
-            Dim tdSmiDateDifference As TimeSpan
+            ResponseData.Clear()
+            Dim tsDifference As TimeSpan
             If ndb.LicensePackages IsNot Nothing AndAlso ndb.LicensePackages.Rows.Count > 0 Then
                 If ndb.LicensePackages(0).IsDBDateZeroNull Then _
                             ndb.LicensePackages(0).DBDateZero = DBDateZero
-                tdSmiDateDifference = ndb.LicensePackages(0).DBDateZero - DBDateZero
+                tsDifference = ndb.LicensePackages(0).DBDateZero - DBDateZero
             Else
                 If ndb.LicenseRequest(0).IsDBDateZeroNull Then _
                             ndb.LicenseRequest(0).DBDateZero = DBDateZero
-                tdSmiDateDifference = ndb.LicenseRequest(0).DBDateZero - DBDateZero
+                tsDifference = ndb.LicenseRequest(0).DBDateZero - DBDateZero
             End If
-            If Math.Abs(tdSmiDateDifference.TotalMinutes) > 1 Then
-                AdjustTimeValues(tdSmiDateDifference, ndb)
+            If Math.Abs(tsDifference.TotalMinutes) > 1 Then
+                AdjustTimeValues(tsDifference, ndb)
             End If
 
             ndb.AcceptChanges()
@@ -1446,7 +1446,7 @@ Public Class MELRADEXLicense
                     ls.ActiveMachines.Add(FoundActRow.Key, FoundActRow)
                 End If
                 With FoundActRow
-                    FoundActRow.Limit1Current += Limit1Increment
+                    .Limit1Current += Limit1Increment
                     .Limit2Current += Limit2Increment
                     .Limit3Current += Limit3Increment
                 End With
@@ -1488,7 +1488,7 @@ Public Class MELRADEXLicense
                 Dim cProductId As ProductIds = Entry.Key
                 Dim intProductId As Integer = CInt(cProductId)
                 Dim ls As MELRADEX_LicenseSummary = Entry.Value
-                Dim blProductCanBeActivated As Boolean = AllProductsAllowingActivation.Contains(cProductId)
+                Dim ProductCanBeActivated As Boolean = AllProductsAllowingActivation.Contains(cProductId)
                 If ls.UpdatePending Then
 
                     '  The temp licenses of the product ordered by creation determine the order
@@ -1536,7 +1536,7 @@ Public Class MELRADEXLicense
                     If ls.ActiveMachines IsNot Nothing Then
                         '  Add any activation records that need to be saved to identify an invalid activation
                         ' If application has modified activations and needs to change
-                        Dim lKvPAMachineDeletionList As New Generic.List(Of String)
+                        Dim DeletedMachineKeys As New Generic.List(Of String)
                         For Each kvpActiveMachine As KeyValuePair(Of String, MELRADEX_ActiveMachine) In ls.ActiveMachines
                             Dim ActMachine As MELRADEX_ActiveMachine = kvpActiveMachine.Value
                             With ActMachine
@@ -1592,12 +1592,12 @@ Public Class MELRADEXLicense
 
                                     If .FromTempLicense Then
                                         '  If the product no longer permits activations or the machine has no seats, delete it
-                                        If (blProductCanBeActivated = False OrElse (.ServerCount = 0) AndAlso (.WorkstationCount = 0)) Then
+                                        If (ProductCanBeActivated = False OrElse (.ServerCount = 0) AndAlso (.WorkstationCount = 0)) Then
                                             Dim ActRow As DBLicense.ActivationsRow = m_TempLicenseDB.Activations.FindByActivationId(.ActivationId)
                                             If ActRow Is Nothing Then Continue For
                                             m_TempLicenseDB.Activations.Rows.Remove(ActRow)
                                             UnsavedChanges = True
-                                            lKvPAMachineDeletionList.Add(kvpActiveMachine.Key)
+                                            DeletedMachineKeys.Add(kvpActiveMachine.Key)
                                             Continue For
                                         End If
                                     End If
@@ -1618,7 +1618,7 @@ Public Class MELRADEXLicense
                                                     .ActivationId = Guid.Empty
                                                 End If
                                             End If
-                                            Dim activationDb As DBLicense.LicensesRow = FindLicenseForTempActivation(DBLicenseList, ActMachine.ServerCount, ActMachine.WorkstationCount, ActMachine.ComputerName)
+                                            Dim ActivationLicense As DBLicense.LicensesRow = FindLicenseForTempActivation(DBLicenseList, ActMachine.ServerCount, ActMachine.WorkstationCount, ActMachine.ComputerName)
 
                                             '   Find an activations row with that computer name
                                             If ActRow Is Nothing Then
@@ -1686,7 +1686,7 @@ Public Class MELRADEXLicense
                                                         .Expiration = DBDateZero
                                                         .Flags = ActMachine.Flags
                                                         .IsValid = True
-                                                        .LicenseId = activationDb.LicenseId
+                                                        .LicenseId = ActivationLicense.LicenseId
                                                         .Limit1 = 0
                                                         .Limit2 = 0
                                                         .Limit3 = 0
@@ -1718,10 +1718,10 @@ Public Class MELRADEXLicense
                                             ActRow.ServerCount = .ServerCount
                                             ActRow.WorkstationCount = .WorkstationCount
                                             ActRow.Expiration = .Expiration
-                                            If ActRow.LicenseId <> activationDb.LicenseId Then
+                                            If ActRow.LicenseId <> ActivationLicense.LicenseId Then
                                                 If cMELRADEX.cMELRADEXLog.LogIsActive Then cMELRADEX.cMELRADEXLog.InsertMsg(
-                                                        $"Product={cProductId}, ActivationId={ActRow.ActivationId}, changed LicenseId from {ActRow.LicenseId} to {activationDb.LicenseId}", True, True)
-                                                ActRow.LicenseId = activationDb.LicenseId
+                                                        $"Product={cProductId}, ActivationId={ActRow.ActivationId}, changed LicenseId from {ActRow.LicenseId} to {ActivationLicense.LicenseId}", True, True)
+                                                ActRow.LicenseId = ActivationLicense.LicenseId
                                             End If
                                             ActRow.Limit1 = .Limit1Current
                                             ActRow.Limit2 = .Limit2Current
@@ -1746,8 +1746,8 @@ Public Class MELRADEXLicense
                             End With
                         Next
 
-                        For Each kvp As String In lKvPAMachineDeletionList
-                            Entry.Value.ActiveMachines.Remove(kvp)
+                        For Each MachineKey As String In DeletedMachineKeys
+                            Entry.Value.ActiveMachines.Remove(MachineKey)
                         Next
 
                     End If
@@ -1836,7 +1836,7 @@ Public Class MELRADEXLicense
                 '   tied to this license in the activation file
                 Dim Activations = From a In m_PrimaryLicenseDB.Activations
                                   Where a.LicenseId = LicenseId AndAlso a.IsValid AndAlso
-                                        CShort(a.ServerCount + a.WorkstationCount) > 0
+                                        a.ServerCount + a.WorkstationCount > 0
                                   Group By LicId = a.LicenseId Into NumServers = Sum(a.ServerCount),
                                          NumWrk = Sum(a.WorkstationCount)
                 Dim NumServersUsed As Integer = 0
@@ -1852,7 +1852,7 @@ Public Class MELRADEXLicense
                 End If
                 Dim ActivationsTemp = From a In m_TempLicenseDB.Activations
                                       Where a.LicenseId = LicenseId AndAlso a.IsValid AndAlso
-                                            CShort(a.ServerCount + a.WorkstationCount) > 0 AndAlso
+                                            a.ServerCount + a.WorkstationCount > 0 AndAlso
                                             (a.Expiration = DBDateZero OrElse a.Expiration >= Today)
                                       Group By LicId = a.LicenseId Into NumServers = Sum(a.ServerCount),
                                           NumWrk = Sum(a.WorkstationCount)
@@ -1910,9 +1910,9 @@ Public Class MELRADEXLicense
 
             If RequestDB.LicensePackages(0).IsDBDateZeroNull = True Then _
                 RequestDB.LicensePackages(0).DBDateZero = DBDateZero
-            Dim tsSmiDateDifference As TimeSpan = RequestDB.LicensePackages(0).DBDateZero - DBDateZero
-            If Math.Abs(tsSmiDateDifference.TotalMinutes) > 1 Then
-                AdjustTimeValues(tsSmiDateDifference, RequestDB)
+            Dim tsDifference As TimeSpan = RequestDB.LicensePackages(0).DBDateZero - DBDateZero
+            If Math.Abs(tsDifference.TotalMinutes) > 1 Then
+                AdjustTimeValues(tsDifference, RequestDB)
             End If
 
             sr.Dispose()
@@ -2008,7 +2008,7 @@ Public Class MELRADEXLicense
 
             For Each ActRow As DBLicense.ActivationsRow In LookupActivationsTable.Rows
                 With ActRow
-                    If CType(.RowState, DataRowState) <> DataRowState.Deleted Then
+                    If .RowState <> DataRowState.Deleted Then
                         Dim LicRow As DBLicense.LicensesRow = LookupLicensesTable.FindByLicenseId(ActRow.LicenseId)
                         '  Ignore possible temp activations kept in the primary license file
                         If LicRow.IsValid AndAlso
@@ -2609,7 +2609,7 @@ Public Class MELRADEXLicense
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function GetProductVersions(
-            Optional ByVal ProductIntId As ProductIds = CType(0, ProductIds)
+            Optional ByVal ProductIntId As ProductIds = ProductIds.None
                     ) _
             As Generic.List(Of ProductVersionInfo)
         Dim Ret As Generic.List(Of ProductVersionInfo)
@@ -2620,24 +2620,24 @@ Public Class MELRADEXLicense
         Try
             ModProc = cMELRADEX.MELRADEXEnter(ModuleName & ".GetProductVersions", EnterExitTraceLevels.Detail)
 
-            If ProductIntId = 0 Then ProductIntId = cMELRADEX.MELRADEX_ProductId
+            If ProductIntId = ProductIds.None Then ProductIntId = cMELRADEX.MELRADEX_ProductId
             LicServ = ConnectToLicenseService()
 
             Dim PVIArray As List(Of MELRADEXLicServ.ProductVersionInfo) = LicServ.GetProductVersions(CInt(ProductIntId))
             Ret = New List(Of ProductVersionInfo)
             For Each PVI As MELRADEXLicServ.ProductVersionInfo In PVIArray
-                Dim PII As New ProductVersionInfo
-                PII.CurrentRelease = PVI.CurrentRelease
-                PII.CurrentVersion = PVI.CurrentVersion
-                PII.CurrentVersionString = PVI.CurrentVersionString
-                PII.Flags = CType(PVI.Flags, ProductVersionInfo.ProductVersionInfo_Flags)
-                PII.MajorVersion = PVI.MajorVersion
-                PII.Message = PVI.Message
-                PII.MinorVersion = PVI.MinorVersion
-                PII.ProductIntId = CType(PVI.ProductIntId, ProductIds)
-                PII.SupportEndDate = PVI.SupportEndDate
-                PII.UpdateURL = PVI.UpdateURL
-                Ret.Add(PII)
+                Dim VersionInfo As New ProductVersionInfo
+                VersionInfo.CurrentRelease = PVI.CurrentRelease
+                VersionInfo.CurrentVersion = PVI.CurrentVersion
+                VersionInfo.CurrentVersionString = PVI.CurrentVersionString
+                VersionInfo.Flags = CType(PVI.Flags, ProductVersionInfo.ProductVersionInfo_Flags)
+                VersionInfo.MajorVersion = PVI.MajorVersion
+                VersionInfo.Message = PVI.Message
+                VersionInfo.MinorVersion = PVI.MinorVersion
+                VersionInfo.ProductIntId = CType(PVI.ProductIntId, ProductIds)
+                VersionInfo.SupportEndDate = PVI.SupportEndDate
+                VersionInfo.UpdateURL = PVI.UpdateURL
+                Ret.Add(VersionInfo)
             Next
 
         Catch ex As Exception
@@ -2672,7 +2672,7 @@ Public Class MELRADEXLicense
             ModProc = cMELRADEX.MELRADEXEnter(ModuleName & ".ReportOnLatestVersion", EnterExitTraceLevels.Detail)
 
             Dim ProdNameVersion As String = cMELRADEX.MELRADEX_ProductNameAndVersionFromId(cMELRADEX.MELRADEX_ProductId)
-            Dim LatestProductVersions As Generic.List(Of ProductVersionInfo) = GetProductVersions(0)
+            Dim LatestProductVersions As Generic.List(Of ProductVersionInfo) = GetProductVersions(ProductIds.None)
             If Len(RunningVersionString) = 0 Then RunningVersionString = MELRADEX_ProductVersion()
             Dim RunningVersionComponents As String() = RunningVersionString.Split("."c)
             '  Parse the version. We only care about the first three numbers in the version string
