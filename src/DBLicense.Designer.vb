@@ -537,11 +537,11 @@ Partial Public Class DBLicense
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property ActivationId() As Global.System.Guid
             Get
-                Dim Tvar As Object = MyBase.Item(Me.tableActivations.ActivationIdColumn)
-                If (Tvar Is Nothing) Then
+                Dim ColumnValue As Object = MyBase.Item(Me.tableActivations.ActivationIdColumn)
+                If (ColumnValue Is Nothing) Then
                     Return New Global.System.Guid()
                 Else
-                    Return CType(Tvar,Global.System.Guid)
+                    Return CType(ColumnValue,Global.System.Guid)
                 End If
             End Get
             Set
@@ -553,11 +553,11 @@ Partial Public Class DBLicense
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property LicenseId() As Global.System.Guid
             Get
-                Dim Tvar As Object = MyBase.Item(Me.tableActivations.LicenseIdColumn)
-                If (Tvar Is Nothing) Then
+                Dim ColumnValue As Object = MyBase.Item(Me.tableActivations.LicenseIdColumn)
+                If (ColumnValue Is Nothing) Then
                     Return New Global.System.Guid()
                 Else
-                    Return CType(Tvar,Global.System.Guid)
+                    Return CType(ColumnValue,Global.System.Guid)
                 End If
             End Get
             Set

@@ -103,8 +103,8 @@ Namespace NorriVik
                 Me.StackTrace = .StackTrace
                 Me.EventSeverity = .EventSeverity
                 Me.EventCategory = .EventCategory
-                Me.AppValue1 = MELRADEXEx.AppValue1
-                Me.AppValue2 = MELRADEXEx.AppValue2
+                Me.AppValue1 = .AppValue1
+                Me.AppValue2 = .AppValue2
                 If .InnerException IsNot Nothing Then Me.InnerExceptionText = _
             MELRADEXStdBaseLib.MELRADEXException.MELRADEX_ExceptionMessage(.InnerException)
             End With
@@ -162,8 +162,7 @@ Namespace NorriVik
         Public Function Clone() As LicExceptionData
             ' A shallow copy is enough because every member is a number, an enum or an immutable
             ' string.
-            Dim LicExData As LicExceptionData = CType(Me.MemberwiseClone, LicExceptionData)
-            Return LicExData
+            Return CType(Me.MemberwiseClone, LicExceptionData)
         End Function
     End Class
 End Namespace
