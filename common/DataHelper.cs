@@ -2,7 +2,6 @@ using System;
 using System.Text;
 using System.Data;
 using MELRADEXStdBaseLib;
-using MELRADEXBaseLib = MELRADEXStdBaseLib.MELRADEXBase;
 
 /////////////////////////////////////////////////////////////////////////
 // Module:          NorriVik4
@@ -49,7 +48,7 @@ static class DataHelper {
                     if (Convert.IsDBNull(Row[dc.Ordinal, DataRowVersion.Original])) {
                         sbDisplay.Append("<DBNull>");
                     } else {
-                        sbDisplay.Append(MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
+                        sbDisplay.Append(MELRADEXBase.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
                     }
                 } else if (Convert.IsDBNull(Row[dc.Ordinal])) {
                     sbDisplay.Append("<DBNull>");
@@ -59,16 +58,16 @@ static class DataHelper {
                         !Convert.IsDBNull(Row[dc.Ordinal, DataRowVersion.Original])
                          ) {
                         sbDisplay.Append(", Original=");
-                        sbDisplay.Append(MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
+                        sbDisplay.Append(MELRADEXBase.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
                     }
                 } else {
-                    sbDisplay.Append(MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal]));
+                    sbDisplay.Append(MELRADEXBase.DisplayObject(Row[dc.Ordinal]));
                     if (Row.RowState == DataRowState.Modified && Row.HasVersion(DataRowVersion.Original)) {
                         if (Convert.IsDBNull(Row[dc.Ordinal, DataRowVersion.Original])) {
                             sbDisplay.Append(", Original=<DBNull>");
-                        } else if (MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal]) != MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original])) {
+                        } else if (MELRADEXBase.DisplayObject(Row[dc.Ordinal]) != MELRADEXBase.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original])) {
                             sbDisplay.Append(", Original=");
-                            sbDisplay.Append(MELRADEXBaseLib.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
+                            sbDisplay.Append(MELRADEXBase.DisplayObject(Row[dc.Ordinal, DataRowVersion.Original]));
                         }
                     }
                 }
@@ -173,11 +172,11 @@ static class DataHelper {
     public static string DisplayDatasetRows(DataSet Dataset, bool AllRows = true) {
         string rDisplay;
         try {
-            StringBuilder ssbDisplay = new StringBuilder(512);
-            foreach (DataTable dn in Dataset.Tables) {
-                DisplayTableRows(dn, ssbDisplay, AllRows);
+            StringBuilder sbDisplay = new StringBuilder(512);
+            foreach (DataTable dt in Dataset.Tables) {
+                DisplayTableRows(dt, sbDisplay, AllRows);
             }
-            rDisplay = ssbDisplay.ToString();
+            rDisplay = sbDisplay.ToString();
         } catch (Exception Exception) {
             MELRADEXCommonSource.MELRADEX_AssertErrAttach(Exception);
             throw;
@@ -282,8 +281,8 @@ static class DataHelper {
     }
 
     public static void AdjustTimeValues(TimeSpan TimeDelta, DataSet DataSet) {
-        foreach (DataTable dn in DataSet.Tables) {
-            AdjustTimeValues(TimeDelta, dn);
+        foreach (DataTable dt in DataSet.Tables) {
+            AdjustTimeValues(TimeDelta, dt);
         }
     }
 
@@ -295,16 +294,16 @@ static class DataHelper {
     /// </summary>
     public static TimeSpan FindAdjustTime(DataTable Table) {
         TimeSpan rTimeDelta;
-        DateTime dtHigh = MELRADEXStdBaseLib.MELRADEXBase.DBDateZero.AddDays(1);
-        DateTime dtLow = MELRADEXStdBaseLib.MELRADEXBase.DBDateZero.AddDays(-1);
+        DateTime dtHigh = MELRADEXBase.DBDateZero.AddDays(1);
+        DateTime dtLow = MELRADEXBase.DBDateZero.AddDays(-1);
         rTimeDelta = TimeSpan.Zero;
         foreach (DataRow drTemp in Table.Rows) {
             if (drTemp.RowState != DataRowState.Deleted) {
                 foreach (DataColumn dc in Table.Columns) {
                     if (!Convert.IsDBNull(drTemp[dc.Ordinal]) && dc.DataType == typeof(DateTime)) {
                         DateTime dt = Convert.ToDateTime(drTemp[dc]);
-                        if (dt <= dtHigh && dt >= dtLow && dt != MELRADEXStdBaseLib.MELRADEXBase.DBDateZero) {
-                            rTimeDelta = dt - MELRADEXStdBaseLib.MELRADEXBase.DBDateZero;
+                        if (dt <= dtHigh && dt >= dtLow && dt != MELRADEXBase.DBDateZero) {
+                            rTimeDelta = dt - MELRADEXBase.DBDateZero;
                             break;
                         }
                     }
@@ -323,16 +322,16 @@ static class DataHelper {
     /// </summary>
     public static TimeSpan FindAdjustTime(DataSet DataSet) {
         TimeSpan rTimeDelta = new TimeSpan();
-        foreach (DataTable dn in DataSet.Tables) {
-            rTimeDelta = FindAdjustTime(dn);
+        foreach (DataTable dt in DataSet.Tables) {
+            rTimeDelta = FindAdjustTime(dt);
             if (rTimeDelta != TimeSpan.Zero) break;
         }
         return rTimeDelta;
     }
 
     public static void ForceAllUTCTimes(DataSet DataSet) {
-        foreach (DataTable dn in DataSet.Tables) {
-            ForceAllUTCTimes(dn);
+        foreach (DataTable dt in DataSet.Tables) {
+            ForceAllUTCTimes(dt);
         }
     }
 

@@ -11,7 +11,7 @@ using MELRADEXStdBaseLib;
 
 /////////////////////////////////////////////////////////////////////////
 // Module:          NorriVik4
-// File:            LibMain.cs
+// File:            MELRADEXCommonSource.cs
 /////////////////////////////////////////////////////////////////////////
 
 
@@ -129,7 +129,7 @@ static class MELRADEXCommonSource {
         try {
             ResourceManager MgrTemp = TextResourceMgr();
             if (MgrTemp != null) {
-                rVal = TextResourceMgr().GetString(Key);
+                rVal = MgrTemp.GetString(Key);
             }
             if (rVal == null) {
                 rVal = "Undefined Msg: " + Key;
@@ -163,7 +163,7 @@ static class MELRADEXCommonSource {
         try {
             ResourceManager MgrTemp = TextResourceMgr();
             if (MgrTemp != null) {
-                rVal = TextResourceMgr().GetString(Key, CultureInfo);
+                rVal = MgrTemp.GetString(Key, CultureInfo);
             }
             if (rVal == null) {
                 rVal = "Undefined Msg: " + Key;
@@ -200,7 +200,7 @@ static class MELRADEXCommonSource {
         try {
             ResourceManager MgrTemp = TextResourceMgr();
             if (MgrTemp != null) {
-                rVal = TextResourceMgr().GetString(MsgNumber.ToString());
+                rVal = MgrTemp.GetString(MsgNumber.ToString());
             }
             if (rVal == null) {
                 rVal = "Undefined Msg: " + MsgNumber.ToString();

@@ -14,30 +14,30 @@ internal static class NumericHelper
       return false;
     if (expression is string str)
     {
-      double result1;
-      if (double.TryParse(str, NumberStyles.Any, (IFormatProvider) CultureInfo.CurrentCulture, out result1))
+      double number;
+      if (double.TryParse(str, NumberStyles.Any, CultureInfo.CurrentCulture, out number))
         return true;
       if (str.StartsWith("0x", StringComparison.OrdinalIgnoreCase))
       {
-        long result2;
-        if (long.TryParse(str.Substring("0x".Length), NumberStyles.AllowHexSpecifier, (IFormatProvider) CultureInfo.CurrentCulture, out result2))
+        long hexNumber;
+        if (long.TryParse(str.Substring("0x".Length), NumberStyles.AllowHexSpecifier, CultureInfo.CurrentCulture, out hexNumber))
           return true;
       }
       else
       {
-        long result3;
-        if (str.StartsWith("&H", StringComparison.OrdinalIgnoreCase) && long.TryParse(str.Substring("&H".Length), NumberStyles.AllowHexSpecifier, (IFormatProvider) CultureInfo.CurrentCulture, out result3))
+        long hexNumber;
+        if (str.StartsWith("&H", StringComparison.OrdinalIgnoreCase) && long.TryParse(str.Substring("&H".Length), NumberStyles.AllowHexSpecifier, CultureInfo.CurrentCulture, out hexNumber))
           return true;
       }
     }
     else
     {
-      double result4;
-      if (double.TryParse(expression.ToString(), out result4))
+      double number;
+      if (double.TryParse(expression.ToString(), out number))
         return true;
     }
-    bool result5;
-    return bool.TryParse(expression.ToString(), out result5);
+    bool flag;
+    return bool.TryParse(expression.ToString(), out flag);
   }
 
   /// <summary>
@@ -46,25 +46,25 @@ internal static class NumericHelper
   /// </summary>
   internal static double Val(string expression)
   {
-    double result;
+    double number;
     if (expression == null)
       return 0.0;
     if (expression.StartsWith("0x", StringComparison.OrdinalIgnoreCase))
     {
-      long result1;
-      if (long.TryParse(expression.Substring("0x".Length), NumberStyles.AllowHexSpecifier, (IFormatProvider) CultureInfo.CurrentCulture, out result1))
-        return (double) result1;
+      long hexNumber;
+      if (long.TryParse(expression.Substring("0x".Length), NumberStyles.AllowHexSpecifier, CultureInfo.CurrentCulture, out hexNumber))
+        return hexNumber;
     }
     else
     {
-      long result2;
-      if (expression.StartsWith("&H", StringComparison.OrdinalIgnoreCase) && long.TryParse(expression.Substring("&H".Length), NumberStyles.AllowHexSpecifier, (IFormatProvider) CultureInfo.CurrentCulture, out result2))
-        return (double) result2;
+      long hexNumber;
+      if (expression.StartsWith("&H", StringComparison.OrdinalIgnoreCase) && long.TryParse(expression.Substring("&H".Length), NumberStyles.AllowHexSpecifier, CultureInfo.CurrentCulture, out hexNumber))
+        return hexNumber;
     }
     for (int length = expression.Length; length > 0; --length)
     {
-      if (double.TryParse(expression.Substring(0, length), out result))
-        return result;
+      if (double.TryParse(expression.Substring(0, length), out number))
+        return number;
     }
     return 0.0;
   }
@@ -74,16 +74,16 @@ internal static class NumericHelper
   /// </summary>
   internal static double Val(object expression)
   {
-    double result1;
+    double number;
     if (expression == null)
       return 0.0;
-    if (double.TryParse(expression.ToString(), out result1))
-      return result1;
-    bool result2;
-    if (bool.TryParse(expression.ToString(), out result2))
-      return result2 ? -1.0 : 0.0;
-    DateTime result3;
-    return DateTime.TryParse(expression.ToString(), out result3) ? (double) result3.Day : 0.0;
+    if (double.TryParse(expression.ToString(), out number))
+      return number;
+    bool flag;
+    if (bool.TryParse(expression.ToString(), out flag))
+      return flag ? -1.0 : 0.0;
+    DateTime date;
+    return DateTime.TryParse(expression.ToString(), out date) ? date.Day : 0.0;
   }
 
   /// <summary>
@@ -91,7 +91,7 @@ internal static class NumericHelper
   /// </summary>
   internal static int Val(char expression)
   {
-    int result;
-    return int.TryParse(expression.ToString(), out result) ? result : 0;
+    int digit;
+    return int.TryParse(expression.ToString(), out digit) ? digit : 0;
   }
 }
