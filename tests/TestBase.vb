@@ -17,7 +17,7 @@ Friend Module TestBase
 End Module
 
 ''' <summary>
-''' The licence object behind its checks (PLAN.md): taken without its constructor, whose assembly-token check refuses
+''' The licence object behind its checks: taken without its constructor, whose assembly-token check refuses
 ''' this build, and handed the licence string, dataset and org id that LoadLicenseString would have set.
 ''' </summary>
 Friend Module Behind
