@@ -24,15 +24,15 @@ Namespace NorriVik.DBLicenseTableAdapters
             Dim adapter As New LicenseGroupsTableAdapter()
             'Set connection to current live version
             Dim connection As Global.System.Data.SqlClient.SqlConnection = adapter.Connection
-            Dim connectionstringbuilder As New Global.System.Data.SqlClient.SqlConnectionStringBuilder(connection.ConnectionString)
+            Dim builder As New Global.System.Data.SqlClient.SqlConnectionStringBuilder(connection.ConnectionString)
             If System.Environment.MachineName.ToUpperInvariant() = "PRODSERVER" OrElse System.Environment.MachineName.ToUpperInvariant() = "ACCTSERVER" Then
-                connectionstringbuilder.DataSource = "prodserver\sql"
-                connection.ConnectionString = connectionstringbuilder.ConnectionString
+                builder.DataSource = "prodserver\sql"
+                connection.ConnectionString = builder.ConnectionString
             Else
-                connectionstringbuilder.DataSource = "prodserver.example\sql"
-                connection.ConnectionString = connectionstringbuilder.ConnectionString
+                builder.DataSource = "prodserver.example\sql"
+                connection.ConnectionString = builder.ConnectionString
             End If
-            If MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.LogIsActive Then MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg(String.Format("LicenseGroupsTableAdapter DataSource={0}, InitialCatalog={1}, IntegratedSecurity={2}", connectionstringbuilder.DataSource, connectionstringbuilder.InitialCatalog, connectionstringbuilder.IntegratedSecurity), True, True)
+            If MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.LogIsActive Then MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg(String.Format("LicenseGroupsTableAdapter DataSource={0}, InitialCatalog={1}, IntegratedSecurity={2}", builder.DataSource, builder.InitialCatalog, builder.IntegratedSecurity), True, True)
             For Each cmd As Global.System.Data.SqlClient.SqlCommand In adapter.CommandCollection
                 cmd.Connection = connection
             Next

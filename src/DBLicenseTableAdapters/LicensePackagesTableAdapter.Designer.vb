@@ -31,8 +31,8 @@ Namespace NorriVik.DBLicenseTableAdapters
                 conn.ConnectionString = conn.ConnectionString.Replace("spiprod\sql", "spiprod.example\sql")
             End If
             If MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.LogIsActive Then
-                Dim aBuilder As System.Data.SqlClient.SqlConnectionStringBuilder = New System.Data.SqlClient.SqlConnectionStringBuilder(conn.ConnectionString)
-                MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg(String.Format("LicensePackagesTableAdapter DataSource={0}, InitialCatalog={1}, IntegratedSecurity={2}", aBuilder.DataSource, aBuilder.InitialCatalog, aBuilder.IntegratedSecurity), True, True)
+                Dim builder As System.Data.SqlClient.SqlConnectionStringBuilder = New System.Data.SqlClient.SqlConnectionStringBuilder(conn.ConnectionString)
+                MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg(String.Format("LicensePackagesTableAdapter DataSource={0}, InitialCatalog={1}, IntegratedSecurity={2}", builder.DataSource, builder.InitialCatalog, builder.IntegratedSecurity), True, True)
             End If
             For Each cmd As System.Data.SqlClient.SqlCommand In newAdapter.CommandCollection
                 cmd.Connection = conn

@@ -26,24 +26,24 @@ Namespace NorriVik.DBLicenseTableAdapters
         Private _clearBeforeFill As Boolean
         
         Public Shared Function CreateAdapter() As Products_SummaryForOrgIdTableAdapter
-            Dim Product_SummaryForOrgIdTA As Products_SummaryForOrgIdTableAdapter = New Products_SummaryForOrgIdTableAdapter
-            Dim SQLConnection As System.Data.SqlClient.SqlConnection = Product_SummaryForOrgIdTA.Connection
+            Dim tableAdapter As Products_SummaryForOrgIdTableAdapter = New Products_SummaryForOrgIdTableAdapter
+            Dim connection As System.Data.SqlClient.SqlConnection = tableAdapter.Connection
             If Environment.MachineName.ToUpperInvariant = "DBHOST1" OrElse Environment.MachineName.ToUpperInvariant = "DBHOST2" Then
-                SQLConnection.ConnectionString = SQLConnection.ConnectionString.Replace("dbhost1.corp.example\sql", "dbhost1\sql")
+                connection.ConnectionString = connection.ConnectionString.Replace("dbhost1.corp.example\sql", "dbhost1\sql")
             Else
-                SQLConnection.ConnectionString = SQLConnection.ConnectionString.Replace("dbhost1\sql", "dbhost1.corp.example\sql")
+                connection.ConnectionString = connection.ConnectionString.Replace("dbhost1\sql", "dbhost1.corp.example\sql")
             End If
             If MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.LogIsActive Then
-                Dim sb As New System.Data.SqlClient.SqlConnectionStringBuilder(SQLConnection.ConnectionString)
-                MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg($"Products_SummaryForOrgIdTableAdapter DataSource={sb.DataSource}, InitialCatalog={sb.InitialCatalog}, IntegratedSecurity={sb.IntegratedSecurity}", True, True)
+                Dim builder As New System.Data.SqlClient.SqlConnectionStringBuilder(connection.ConnectionString)
+                MELRADEXCommonSource.cMELRADEX.cMELRADEXLog.InsertMsg($"Products_SummaryForOrgIdTableAdapter DataSource={builder.DataSource}, InitialCatalog={builder.InitialCatalog}, IntegratedSecurity={builder.IntegratedSecurity}", True, True)
             End If
-            Dim commands() As System.Data.SqlClient.SqlCommand = Product_SummaryForOrgIdTA.CommandCollection
+            Dim commands() As System.Data.SqlClient.SqlCommand = tableAdapter.CommandCollection
             Dim Command As System.Data.SqlClient.SqlCommand
             For Each Command In commands
-                Command.Connection = SQLConnection
+                Command.Connection = connection
             Next
 
-            Return Product_SummaryForOrgIdTA
+            Return tableAdapter
         End Function
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
